@@ -1,0 +1,77 @@
+Public Class Form1Tests
+    Implements IDisposable
+
+    Private ReadOnly folder As String = Path.GetDirectoryName(GetType(Form1).Assembly.Location)
+    Private ReadOnly form As New Form1
+    Private timer As New Timer
+
+    Public Sub New()
+        ' Form1 starts elsword1.bat and elsword2.bat from the folder it runs in.
+        Directory.SetCurrentDirectory(folder)
+        File.Delete(Path.Combine(folder, "file.lua"))
+        form.Show()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        timer.Dispose()
+        form.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Answers each dialog with its button buttonText, after typing fileName as its file name,
+    ''' and closes a message box, so that a failed job fails its test instead of blocking it.
+    ''' </summary>
+    Private Sub Answer(buttonText As String, Optional fileName As String = Nothing)
+        timer.Dispose()
+        timer = New Timer With {.Interval = 100}
+        AddHandler timer.Tick,
+            Sub()
+                For Each dialog In Application.OpenForms.Cast(Of Form)().Where(Function(f) Not TypeOf f Is Form1).ToList()
+                    Dim controls = dialog.Controls.Cast(Of Control)()
+                    Dim button = controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text = buttonText)
+                    If button Is Nothing Then
+                        dialog.Close()
+                        Continue For
+                    End If
+                    If fileName IsNot Nothing Then controls.OfType(Of ComboBox)().Single(Function(c) c.Text = "Open Lua").Text = fileName
+                    button.PerformClick()
+                Next
+            End Sub
+        timer.Start()
+    End Sub
+
+    Private Function OpenLua(text As String) As String
+        Dim lua = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString() & ".lua")
+        File.WriteAllText(lua, text)
+        Answer("Open", lua)
+        form.OpenToolStripMenuItem.PerformClick()
+        Return lua
+    End Function
+
+    <Fact>
+    Public Sub OpenShowsTheFileAndNamesItInTheTitle()
+        Dim lua = OpenLua("local hp = 100")
+        Assert.Equal("local hp = 100", form.RichTextBox1.Text)
+        Assert.EndsWith(Path.GetFileName(lua) & "]", form.Text)
+        Assert.False(File.Exists(Path.Combine(folder, "file.txt")))
+    End Sub
+
+    <Fact>
+    Public Sub SaveWritesTheEditBackIntoTheOpenedFile()
+        Dim lua = OpenLua("local hp = 100")
+        form.RichTextBox1.Text = "local hp = 200"
+        form.SaveToolStripMenuItem.PerformClick()
+        Assert.Equal("local hp = 200", File.ReadAllText(lua))
+        Assert.False(File.Exists(Path.Combine(folder, "file.out")))
+    End Sub
+
+    <Fact>
+    Public Sub CancelledOpenChangesNothing()
+        form.RichTextBox1.Text = "unsaved"
+        Answer("Cancel")
+        form.OpenToolStripMenuItem.PerformClick()
+        Assert.Equal("unsaved", form.RichTextBox1.Text)
+        Assert.Equal("ElswordLuaEditor", form.Text)
+        Assert.False(File.Exists(Path.Combine(folder, "file.lua")))
+    End Sub
+End Class
