@@ -33,7 +33,7 @@ Public Class Form1Tests
                         dialog.Close()
                         Continue For
                     End If
-                    If fileName IsNot Nothing Then controls.OfType(Of ComboBox)().Single(Function(c) c.Text = "Open Lua").Text = fileName
+                    If fileName IsNot Nothing Then controls.OfType(Of ComboBox)().Single(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = fileName
                     button.PerformClick()
                 Next
             End Sub
@@ -54,6 +54,9 @@ Public Class Form1Tests
         Assert.Equal("local hp = 100", form.RichTextBox1.Text)
         Assert.EndsWith(Path.GetFileName(lua) & "]", form.Text)
         Assert.False(File.Exists(Path.Combine(folder, "file.txt")))
+        ' A second Open clears what the first left in the program's folder.
+        OpenLua("local mp = 50")
+        Assert.Equal("local mp = 50", form.RichTextBox1.Text)
     End Sub
 
     <Fact>
