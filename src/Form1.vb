@@ -41,20 +41,28 @@ Public Class Form1
         Return AppPath
     End Function
     Private Sub SaveToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveToolStripMenuItem.Click
-        Dim writer As New StreamWriter(AppPath() + "file.sav")
-        writer.Write(RichTextBox1.Text)
-        writer.Close()
-        Dim proc As New Process
-        proc.StartInfo.FileName = "elsword2.bat"
-        proc.StartInfo.UseShellExecute = True
-        proc.Start()
-        proc.WaitForExit()
-        ' Requires a prior Open, the only place luaPath is set. The delete is needed because
-        ' File.Copy will not overwrite.
-        If IO.File.Exists(luaPath) = True Then
-            IO.File.Delete(luaPath)
-        End If
-        IO.File.Copy(AppPath() + "file.out", luaPath)
-        IO.File.Delete(AppPath() + "file.out")
+        Try
+            ' Clear a stale file.out first, so that only this batch step's output replaces the opened file.
+            If IO.File.Exists(AppPath() + "file.out") = True Then
+                IO.File.Delete(AppPath() + "file.out")
+            End If
+            Dim writer As New StreamWriter(AppPath() + "file.sav")
+            writer.Write(RichTextBox1.Text)
+            writer.Close()
+            Dim proc As New Process
+            proc.StartInfo.FileName = "elsword2.bat"
+            proc.StartInfo.UseShellExecute = True
+            proc.Start()
+            proc.WaitForExit()
+            ' Requires a prior Open, the only place luaPath is set. The delete is needed because
+            ' File.Copy will not overwrite; it waits for file.out, so a failed batch step loses no file.
+            If IO.File.Exists(luaPath) = True AndAlso IO.File.Exists(AppPath() + "file.out") = True Then
+                IO.File.Delete(luaPath)
+            End If
+            IO.File.Copy(AppPath() + "file.out", luaPath)
+            IO.File.Delete(AppPath() + "file.out")
+        Catch ex As Exception
+            MsgBox(ex.ToString())
+        End Try
     End Sub
 End Class

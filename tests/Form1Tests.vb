@@ -69,6 +69,25 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Public Sub SaveKeepsTheFileWhenNothingIsOpenOrTheBatchStepWritesNothing()
+        ' Save before any Open shows the error instead of ending the program.
+        form.RichTextBox1.Text = "stale"
+        Answer("OK")
+        form.SaveToolStripMenuItem.PerformClick()
+        ' A batch step that writes no file.out leaves the opened file as it was.
+        Dim lua = OpenLua("local hp = 100")
+        Dim bat = Path.Combine(folder, "elsword2.bat")
+        Dim stub = File.ReadAllText(bat)
+        File.WriteAllText(bat, "#!/bin/sh" & vbLf)
+        Try
+            form.SaveToolStripMenuItem.PerformClick()
+        Finally
+            File.WriteAllText(bat, stub)
+        End Try
+        Assert.Equal("local hp = 100", File.ReadAllText(lua))
+    End Sub
+
+    <Fact>
     Public Sub CancelledOpenChangesNothing()
         form.RichTextBox1.Text = "unsaved"
         Answer("Cancel")
